@@ -1,0 +1,44 @@
+Imports System.Data
+Imports System.Data.SqlClient
+
+Public Class frmLoginDetails
+
+    Const ConnectionString As String = "Data Source=.\SqlExpress; Integrated Security=True; " + "AttachDbFilename=|DataDirectory|\SI_DB.mdf; User Instance=true;"
+
+    Private ReadOnly Property Connection As SqlConnection
+        Get
+            Connection = New SqlConnection(ConnectionString)
+            Connection.Open()
+            Return Connection
+        End Get
+    End Property
+
+    Function GetData() As DataView
+
+        Dim Query As String = "SELECT RTRIM(Username)[User Name],RTRIM(Password)[Password] FROM users "
+        Dim DS As _
+          New DataSet()
+
+        Try
+            Dim cmd As _
+             New SqlCommand()
+            Dim da As _
+              New SqlDataAdapter()
+
+            cmd.CommandText = Query
+            cmd.Connection = Connection
+            da.SelectCommand = cmd
+            da.Fill(DS)
+
+            GetData = DS.Tables(0).DefaultView
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+    Private Sub frmLoginDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        DataGridView1.DataSource = GetData()
+    End Sub
+End Class
