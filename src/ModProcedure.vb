@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 Module ModProcedure
-    Public con As New SqlConnection("Data Source=.\SqlExpress; Integrated Security=True; AttachDbFilename=|DataDirectory|\SI_DB.mdf; User Instance=true;")
+    Public con As New SqlConnection(My.Settings.SI_DBConnectionString)
     Public Sub FillListView(ByRef lvList As ListView, ByRef myData As SqlDataReader)
         Do While myData.Read
             Dim lvItem As New ListViewItem
@@ -26,7 +26,7 @@ Module ModProcedure
     End Sub
 
     Public Sub SetConnection(Optional Firstcomp As Boolean = False)
-        Dim str As String = "Data Source=.\SqlExpress; Integrated Security=True; AttachDbFilename=|DataDirectory|\SI_DB.mdf; User Instance=true;"
+        Dim str As String = My.Settings.SI_DBConnectionString
 
         Try
             If Not IsNothing(con) Then

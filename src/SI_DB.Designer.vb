@@ -4,6 +4,11 @@ Option Explicit On
 Imports System.Data.Objects.DataClasses
 Imports System.Runtime.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+<Assembly: EdmRelationshipAttribute("SI_DBModel", "FK_BillInfo_Customer", "Customer", System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Customer), "BillInfo", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(BillInfo))>
+<Assembly: EdmRelationshipAttribute("SI_DBModel", "FK_OrderInfo_Customer", "Customer", System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Customer), "OrderInfo", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(OrderInfo))>
+<Assembly: EdmRelationshipAttribute("SI_DBModel", "FK_Stock_Product", "Product", System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Product), "Stock", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Stock))>
+
 <EdmEntityTypeAttribute(NamespaceName:="SI_DBModel", Name:="sysdiagram")> _
 <Serializable()> _
 <DataContractAttribute(IsReference:=True)> _

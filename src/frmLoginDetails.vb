@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 
 Public Class frmLoginDetails
 
-    Const ConnectionString As String = "Data Source=.\SqlExpress; Integrated Security=True; " + "AttachDbFilename=|DataDirectory|\SI_DB.mdf; User Instance=true;"
+    ReadOnly ConnectionString As String = My.Settings.SI_DBConnectionString
 
     Private ReadOnly Property Connection As SqlConnection
         Get
