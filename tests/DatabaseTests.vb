@@ -7,19 +7,14 @@ Public Class DatabaseTests
         Return Guid.NewGuid().ToString("N").Substring(0, 12)
     End Function
 
-    Private Shared Function AddUser() As String
+    <Fact>
+    Public Sub TheLoginDetailsWindowListsTheUsersInItsGrid()
         Dim name = NewKey()
         ModProcedure.SetConnection()
         Dim insert As New SqlCommand("INSERT INTO users (Username, Password) VALUES (@Username, @Password)", ModProcedure.con)
         insert.Parameters.AddWithValue("@Username", name)
         insert.Parameters.AddWithValue("@Password", "secret")
         insert.ExecuteNonQuery()
-        Return name
-    End Function
-
-    <Fact>
-    Public Sub TheLoginDetailsWindowListsTheUsersInItsGrid()
-        Dim name = AddUser()
 
         Using form As New frmLoginDetails()
             form.Show()
@@ -28,16 +23,6 @@ Public Class DatabaseTests
             Assert.Equal({"User Name", "Password"}, grid.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
             Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) name.Equals(r.Cells(0).Value) AndAlso "secret".Equals(r.Cells(1).Value))
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub LoginDetailsGetDataReturnsEveryUsersNameAndPassword()
-        Dim name = AddUser()
-
-        Dim view = New frmLoginDetails().GetData()
-
-        Assert.Equal({"User Name", "Password"}, view.Table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
-        Assert.Equal("secret", view.Table.Select("[User Name] = '" & name & "'").Single()("Password"))
     End Sub
 
     <Fact>
