@@ -4,13 +4,11 @@ Option Explicit On
 '''<summary>
 '''Typed DataSet of SI_DB: the OrderInfo and Stock tables that the table adapters fill and update.
 '''</summary>
-<Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
 Partial Public Class SI_DBDataSet
     Inherits Global.System.Data.DataSet
     
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "SI_DBDataSet"
         Me.Tables.Add(New OrderInfoDataTable())
         Me.Tables.Add(New StockDataTable())
     End Sub
