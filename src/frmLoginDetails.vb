@@ -28,7 +28,9 @@ Public Class frmLoginDetails
             cmd.CommandText = Query
             cmd.Connection = Connection
             da.SelectCommand = cmd
-            da.Fill(DS)
+            Using cmd.Connection
+                da.Fill(DS)
+            End Using
 
             GetData = DS.Tables(0).DefaultView
 
@@ -40,5 +42,9 @@ Public Class frmLoginDetails
 
     Private Sub frmLoginDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DataGridView1.DataSource = GetData()
+    End Sub
+
+    Private Sub DataGridView1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
+        If DataGridView1.Columns(e.ColumnIndex).Name = "Password" AndAlso TypeOf e.Value Is String Then e.Value = "********"
     End Sub
 End Class

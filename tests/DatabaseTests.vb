@@ -21,7 +21,7 @@ Public Class DatabaseTests
             Dim grid = CType(form.Controls("DataGridView1"), DataGridView)
 
             Assert.Equal({"User Name", "Password"}, grid.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
-            Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) name.Equals(r.Cells(0).Value) AndAlso "secret".Equals(r.Cells(1).Value))
+            Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) name.Equals(r.Cells(0).Value) AndAlso "********".Equals(r.Cells(1).FormattedValue))
         End Using
     End Sub
 
