@@ -16,14 +16,11 @@ Public Class frmLoginDetails
     Function GetData() As DataView
 
         Dim Query As String = "SELECT RTRIM(Username)[User Name],RTRIM(Password)[Password] FROM users "
-        Dim DS As _
-          New DataSet()
+        Dim DS As New DataSet()
 
         Try
-            Dim cmd As _
-             New SqlCommand()
-            Dim da As _
-              New SqlDataAdapter()
+            Dim cmd As New SqlCommand()
+            Dim da As New SqlDataAdapter()
 
             cmd.CommandText = Query
             cmd.Connection = Connection
