@@ -8,8 +8,7 @@ Module ModProcedure
             Dim lvItem As New ListViewItem
             ' IIf evaluates both arguments, so GetValue(0) runs even for a null column; a null
             ' first column shows as empty text.
-            Dim FirstItems As String = IIf(myData.IsDBNull(0), "", myData.GetValue(0))
-            lvItem.Text = FirstItems
+            lvItem.Text = IIf(myData.IsDBNull(0), "", myData.GetValue(0))
 
             ' Column 0 is the item text, so the remaining columns become subitems in query order.
             For a = 1 To myData.FieldCount - 1
